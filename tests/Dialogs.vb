@@ -1,0 +1,33 @@
+Imports System.Reflection
+
+' Answers the modal windows a click opens, since each one blocks until it is closed.
+Friend Module Dialogs
+    ' Runs Action; each modal window it opens is handed, in turn, to the next of Handlers.
+    Public Sub Answer(ByVal Action As Action, ByVal ParamArray Handlers As Action(Of Form)())
+        Dim Waiting As New Queue(Of Action(Of Form))(Handlers)
+        Dim Seen As New HashSet(Of Form)
+        Dim Timer As New Timer With {.Interval = 100}
+        AddHandler Timer.Tick,
+            Sub()
+                Dim Top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.Visible AndAlso Not Seen.Contains(F))
+                If Top Is Nothing OrElse Waiting.Count = 0 Then Return
+                Seen.Add(Top)
+                Waiting.Dequeue()(Top)
+            End Sub
+        Timer.Start()
+        Try
+            Action()
+        Finally
+            Timer.Dispose()
+        End Try
+        Assert.AreEqual(0, Waiting.Count, "a dialog expected was not shown")
+    End Sub
+
+    ' A handler that keeps a message box's text in Said and answers it with Result.
+    Public Function Reply(ByVal Said As List(Of String), Optional ByVal Result As DialogResult = DialogResult.OK) As Action(Of Form)
+        Return Sub(Box)
+                   Said.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
+                   Box.DialogResult = Result
+               End Sub
+    End Function
+End Module
