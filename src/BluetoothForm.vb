@@ -229,6 +229,22 @@ TryConnect:
 
     End Sub
 
+    ' A click on a row shows the channel list over that row's Channel cell.
+    Private Sub ListViewDevices_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListViewDevices.MouseClick
+        MyItem = ListViewDevices.GetItemAt(e.X, e.Y)
+        If (MyItem Is Nothing) Then Return
+        ComboBoxCH.SelectedIndex = -1
+        ComboBoxCH.Location = New System.Drawing.Point(GetColumnStartXposition(2), ListViewDevices.Top + MyItem.Bounds.Top)
+        ComboBoxCH.Visible = True
+        ComboBoxCH.BringToFront()
+    End Sub
+
+    Private Sub ComboBoxCH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCH.SelectedIndexChanged
+        If (ComboBoxCH.SelectedIndex = -1 Or MyItem Is Nothing) Then Return
+        MyItem.SubItems(2).Text = ComboBoxCH.Text
+        ComboBoxCH.Visible = False
+    End Sub
+
     Private Sub BluetoothForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reset here so the check after the connect loop starts from 0.
         MainForm.DeviceInUse = 0

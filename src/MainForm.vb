@@ -32,16 +32,31 @@ Public Class MainForm
         SettingsForm.ShowDialog(Me)
     End Sub
 
-    Private Function LED(ByVal Channel As String) As Label
-        Return {LEDCH1, LEDCH2, LEDCH3, LEDCH4, LEDCH5, LEDCH6, LEDMIC}.First(Function(L) 0 = String.Compare(L.Text, Channel, True))
-    End Function
+    ' Fills Bluetooth Setup's list with the devices found when its Discover button asked for them.
+    Private Sub Discovery_OnDiscoveryCompleted(ByVal Sender As Object, ByVal Devices As wclBluetoothDevice()) Handles Discovery.OnDiscoveryCompleted
+        If (BluetoothForm.ButtonPushed <> 1) Then Return
+        BluetoothForm.ListViewDevices.Items.Clear()
+        For Each Device As wclBluetoothDevice In Devices
+            BluetoothForm.ListViewDevices.Items.Add(New ListViewItem({Device.Address, Device.Name, "Select Channel"}))
+        Next
+        BluetoothForm.ButtonConnect.Enabled = True
+        BluetoothForm.ButtonDiscover.BackColor = System.Drawing.SystemColors.Control
+        BluetoothForm.LabelInfo.Text = ""
+    End Sub
+
+    ' Colours the LED of the channel; a text that names no channel lights none.
+    Private Sub SetLED(ByVal Channel As String, ByVal State As Color)
+        For Each LED As Label In {LEDCH1, LEDCH2, LEDCH3, LEDCH4, LEDCH5, LEDCH6, LEDMIC}
+            If (0 = String.Compare(LED.Text, Channel, True)) Then LED.BackColor = State
+        Next
+    End Sub
 
     Public Sub LED_SetPair(ByVal Channel As String)
-        LED(Channel).BackColor = Color.Blue
+        SetLED(Channel, Color.Blue)
     End Sub
 
     Public Sub LED_ConnectAudio(ByVal Channel As String)
-        LED(Channel).BackColor = Color.Lime
+        SetLED(Channel, Color.Lime)
     End Sub
 
     Public Sub SetUp()

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ' Answers the modal windows a click opens, since each one blocks until it is closed.
 Friend Module Dialogs
@@ -6,13 +7,19 @@ Friend Module Dialogs
     Public Sub Answer(ByVal Action As Action, ByVal ParamArray Handlers As Action(Of Form)())
         Dim Waiting As New Queue(Of Action(Of Form))(Handlers)
         Dim Seen As New HashSet(Of Form)
+        Dim Failure As Exception = Nothing
         Dim Timer As New Timer With {.Interval = 100}
         AddHandler Timer.Tick,
             Sub()
                 Dim Top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.Visible AndAlso Not Seen.Contains(F))
                 If Top Is Nothing OrElse Waiting.Count = 0 Then Return
                 Seen.Add(Top)
-                Waiting.Dequeue()(Top)
+                Try
+                    Waiting.Dequeue()(Top)
+                Catch Ex As Exception
+                    Failure = Ex
+                    Top.Close()
+                End Try
             End Sub
         Timer.Start()
         Try
@@ -20,6 +27,7 @@ Friend Module Dialogs
         Finally
             Timer.Dispose()
         End Try
+        If Failure IsNot Nothing Then ExceptionDispatchInfo.Capture(Failure).Throw()
         Assert.AreEqual(0, Waiting.Count, "a dialog expected was not shown")
     End Sub
 
