@@ -59,6 +59,14 @@ Public Class MainForm
         SetLED(Channel, Color.Lime)
     End Sub
 
+    ' Asks where the audio plays, then plays there. OutputForm has no close box, so it is shown only
+    ' when there is an output to choose.
     Public Sub SetUp()
+        Dim Outputs As String() = player.Outputs
+        If (Outputs.Length = 0) Then Return
+        OutputForm.ComboBoxOutPutDevice.Items.Clear()
+        OutputForm.ComboBoxOutPutDevice.Items.AddRange(Outputs)
+        OutputForm.ShowDialog(Me)
+        player.OutputDevice = SelectedOutputDevice
     End Sub
 End Class

@@ -81,6 +81,12 @@ Public Class SettingsForm
         process.StartInfo.FileName = filenameBuilder.ToString()
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
+        ' Mono's shell execute on Linux stops before it hands a document to the desktop's opener, so
+        ' there the opener itself is started with the file.
+        If (Environment.OSVersion.Platform = PlatformID.Unix) Then
+            process.StartInfo.Arguments = process.StartInfo.FileName
+            process.StartInfo.FileName = "xdg-open"
+        End If
         process.Start()
         process.Dispose()
     End Sub
@@ -95,6 +101,12 @@ Public Class SettingsForm
         process.StartInfo.FileName = filenameBuilder.ToString()
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
+        ' Mono's shell execute on Linux stops before it hands a document to the desktop's opener, so
+        ' there the opener itself is started with the file.
+        If (Environment.OSVersion.Platform = PlatformID.Unix) Then
+            process.StartInfo.Arguments = process.StartInfo.FileName
+            process.StartInfo.FileName = "xdg-open"
+        End If
         process.Start()
         process.Dispose()
     End Sub

@@ -9,16 +9,10 @@ Public Class BluetoothSetupTests
         File.WriteAllLines(DevicesFile, {"00:00:00:00:00:0A,Alpha", "00:00:00:00:00:0B,Beta"})
         Environment.SetEnvironmentVariable("WCL_DEVICES", DevicesFile)
         Environment.SetEnvironmentVariable("AUDIO_OUTPUTS", Nothing)
-        MyProject.Forms.MainForm.Show()
     End Sub
 
-    ' Opens Bluetooth Setup from the main window, runs Act in it, then closes it.
     Private Sub InBluetoothSetup(ByVal Act As Action(Of BluetoothForm))
-        Answer(Sub() MyProject.Forms.MainForm.ButtonBluetooth.PerformClick(),
-               Sub(F)
-                   Act(CType(F, BluetoothForm))
-                   F.Close()
-               End Sub)
+        InDialog(MyProject.Forms.MainForm.ButtonBluetooth, Act)
     End Sub
 
     ' Clicks the row as a user does, then picks the channel in the list that shows.

@@ -31,6 +31,16 @@ Friend Module Dialogs
         Assert.AreEqual(0, Waiting.Count, "a dialog expected was not shown")
     End Sub
 
+    ' Opens a dialog with a button of the main window, runs Act in it, then closes it.
+    Public Sub InDialog(Of T As Form)(ByVal Opener As Button, ByVal Act As Action(Of T))
+        MyProject.Forms.MainForm.Show()
+        Answer(Sub() Opener.PerformClick(),
+               Sub(F)
+                   Act(CType(F, T))
+                   F.Close()
+               End Sub)
+    End Sub
+
     ' A handler that keeps a message box's text in Said and answers it with Result.
     Public Function Reply(ByVal Said As List(Of String), Optional ByVal Result As DialogResult = DialogResult.OK) As Action(Of Form)
         Return Sub(Box)
