@@ -240,7 +240,7 @@ TryConnect:
     End Sub
 
     Private Sub ComboBoxCH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCH.SelectedIndexChanged
-        If (ComboBoxCH.SelectedIndex = -1 Or MyItem Is Nothing) Then Return
+        If (ComboBoxCH.SelectedIndex = -1 OrElse MyItem Is Nothing) Then Return
         MyItem.SubItems(2).Text = ComboBoxCH.Text
         ComboBoxCH.Visible = False
     End Sub

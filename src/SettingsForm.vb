@@ -70,6 +70,16 @@ Public Class SettingsForm
         SlideOffset.Value = MainForm.LeftVolume
     End Sub
 
+    ' Mono's shell execute on Linux stops before it hands a document to the desktop's opener, so
+    ' there the opener itself is started with the file.
+    Private Shared Sub StartWithOpener(ByVal process As Process)
+        If (Environment.OSVersion.Platform = PlatformID.Unix) Then
+            process.StartInfo.Arguments = process.StartInfo.FileName
+            process.StartInfo.FileName = "xdg-open"
+        End If
+        process.Start()
+    End Sub
+
     Private Sub ButtonInfo_Click(sender As Object, e As EventArgs) Handles ButtonInfo.Click
         Dim filenameBuilder As StringBuilder
         Dim process As Process
@@ -81,13 +91,7 @@ Public Class SettingsForm
         process.StartInfo.FileName = filenameBuilder.ToString()
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
-        ' Mono's shell execute on Linux stops before it hands a document to the desktop's opener, so
-        ' there the opener itself is started with the file.
-        If (Environment.OSVersion.Platform = PlatformID.Unix) Then
-            process.StartInfo.Arguments = process.StartInfo.FileName
-            process.StartInfo.FileName = "xdg-open"
-        End If
-        process.Start()
+        StartWithOpener(process)
         process.Dispose()
     End Sub
 
@@ -101,13 +105,7 @@ Public Class SettingsForm
         process.StartInfo.FileName = filenameBuilder.ToString()
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
-        ' Mono's shell execute on Linux stops before it hands a document to the desktop's opener, so
-        ' there the opener itself is started with the file.
-        If (Environment.OSVersion.Platform = PlatformID.Unix) Then
-            process.StartInfo.Arguments = process.StartInfo.FileName
-            process.StartInfo.FileName = "xdg-open"
-        End If
-        process.Start()
+        StartWithOpener(process)
         process.Dispose()
     End Sub
 End Class
