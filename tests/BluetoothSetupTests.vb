@@ -56,10 +56,8 @@ Public Class BluetoothSetupTests
     <Test>
     Public Sub ConnectPairsEachDeviceAndSavesThem()
         Dim Main As MainForm = MyProject.Forms.MainForm
-        Dim Setup As BluetoothForm = Nothing
         InBluetoothSetup(
             Sub(F)
-                Setup = F
                 F.ButtonDiscover.PerformClick()
                 PickChannel(F, 0, "CH 2")
                 PickChannel(F, 1, "CH 1")
