@@ -54,10 +54,10 @@ Public Class BluetoothForm
 
         Dim Radios As New wclBluetoothRadios
 
-        ' FileMode.Create empties any saved file as soon as Connect is pressed, so a failed check
-        ' or an empty list leaves the file empty. The relative path resolves against the current
+        ' The saved file is emptied only once the checks pass and connecting starts, so a failed
+        ' check or an empty list keeps it. The relative path resolves against the current
         ' working directory.
-        Dim file As New IO.FileStream(".\bluetooth_data", IO.FileMode.Create, IO.FileAccess.Write)
+        Dim file As New IO.FileStream(".\bluetooth_data", IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
         Dim write As New IO.StreamWriter(file)
 
 
@@ -106,6 +106,7 @@ Public Class BluetoothForm
                         Next
                     Next
 
+                    file.SetLength(0)
                     ButtonConnect.BackColor = System.Drawing.SystemColors.HotTrack
                     LabelInfo.Text = "Connecting Bluetooth Devices..."
 
@@ -189,6 +190,7 @@ TryConnect:
                                 GoTo TryConnect
                             Else
                                 Cursor = Cursors.WaitCursor
+                                MainForm.myDevicesInfo(MainForm.DeviceInUse).Status = MainForm.deviceStatus.Disconnected
                             End If
                         End If
                         ' This 3000 ms pause runs after every row on the UI thread, so six devices
@@ -197,10 +199,11 @@ TryConnect:
                     Next
 
                     ' DeviceInUse holds the index of the last row processed, so audio is connected
-                    ' only for that device. It is 0 only when no row set a channel after Load.
+                    ' only for that device, and only when it connected. It is 0 only when no row set
+                    ' a channel after Load.
                     If (MainForm.DeviceInUse = 0) Then
                         MessageBox.Show("No Device found")
-                    Else
+                    ElseIf (MainForm.myDevicesInfo(MainForm.DeviceInUse).Status = MainForm.deviceStatus.Connected) Then
                         wclShowError(MainForm.HFP(MainForm.DeviceInUse).ConnectAudio())
                         If (MainForm.DeviceInUse = 1) Then
                             MainForm.RadioButtonCH1.Checked = True

@@ -74,6 +74,7 @@ Public Class BluetoothSetupTests
     <Test>
     Public Sub ConnectRefusesUntilEveryDeviceHasAChannelOfItsOwn()
         Dim Said As New List(Of String)
+        File.WriteAllLines("bluetooth_data", {"00:00:00:00:00:0A", "Alpha", "CH 2"})
         InBluetoothSetup(
             Sub(Setup)
                 Setup.ButtonDiscover.PerformClick()
@@ -96,6 +97,7 @@ Public Class BluetoothSetupTests
             End Sub)
         CollectionAssert.AreEqual({"You must select a channel for each device", "You have multiple devices with the same channel selected",
                                    "No devicees to connect", "No Bluetooth Radio Found"}, Said)
+        CollectionAssert.AreEqual({"00:00:00:00:00:0A", "Alpha", "CH 2"}, File.ReadAllLines("bluetooth_data"))
     End Sub
 
     <Test>
@@ -107,10 +109,10 @@ Public Class BluetoothSetupTests
                 Setup.ButtonDiscover.PerformClick()
                 PickChannel(Setup, 0, "CH 5")
                 File.WriteAllText(DevicesFile, "")
-                Answer(Sub() Setup.ButtonConnect.PerformClick(), Reply(Said, DialogResult.Yes), Reply(Said, DialogResult.No), Reply(Said))
+                Answer(Sub() Setup.ButtonConnect.PerformClick(), Reply(Said, DialogResult.Yes), Reply(Said, DialogResult.No))
             End Sub)
         Dim Ask As String = "Could not connect Channel 5. Would you like to try again?"
-        CollectionAssert.AreEqual({Ask, Ask, "The device is not connected."}, Said)
+        CollectionAssert.AreEqual({Ask, Ask}, Said)
         Assert.AreEqual(Color.DimGray, MyProject.Forms.MainForm.LEDCH5.BackColor)
         Assert.AreEqual(0, File.ReadAllLines("bluetooth_data").Length)
     End Sub

@@ -3,22 +3,28 @@ Imports System.Runtime.ExceptionServices
 
 ' Answers the modal windows a click opens, since each one blocks until it is closed.
 Friend Module Dialogs
-    ' Runs Action; each modal window it opens is handed, in turn, to the next of Handlers.
+    ' Runs Action; each modal window it opens is handed, in turn, to the next of Handlers. One more
+    ' is closed and fails the test.
     Public Sub Answer(ByVal Action As Action, ByVal ParamArray Handlers As Action(Of Form)())
         Dim Waiting As New Queue(Of Action(Of Form))(Handlers)
         Dim Seen As New HashSet(Of Form)
         Dim Failure As Exception = Nothing
+        Dim Busy As Boolean
         Dim Timer As New Timer With {.Interval = 100}
         AddHandler Timer.Tick,
             Sub()
                 Dim Top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.Visible AndAlso Not Seen.Contains(F))
-                If Top Is Nothing OrElse Waiting.Count = 0 Then Return
+                If Top Is Nothing OrElse Busy Then Return
                 Seen.Add(Top)
+                Busy = True
                 Try
+                    If Waiting.Count = 0 Then Throw New AssertionException("a dialog not expected was shown: " & Top.Text)
                     Waiting.Dequeue()(Top)
                 Catch Ex As Exception
                     Failure = Ex
                     Top.Close()
+                Finally
+                    Busy = False
                 End Try
             End Sub
         Timer.Start()
