@@ -224,7 +224,7 @@ Partial Class SettingsForm
         'Resizer1
         '
         Me.Resizer1.DesignTimeResolution = New System.Drawing.Size(1600, 900)
-        Me.Resizer1.HostControl = CType(Me, System.Windows.Forms.Control)
+        Me.Resizer1.HostControl = Me
         Me.Resizer1.HostControlStartSize = New System.Drawing.Size(448, 317)
         '
         'SettingsForm

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Text
 Public Class SettingsForm
 
     Private Sub ButtonRefreshReset_Click(sender As Object, e As EventArgs) Handles ButtonRefreshReset.Click
@@ -57,16 +55,16 @@ Public Class SettingsForm
 
     Private Sub SettingsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim volume As Integer
-        Dim tmp As Integer
+        Dim rightVolume As Integer
         ' Only the first channel's volume is shown; the second is read and ignored.
-        MainForm.player.GetPlayerVolume(volume, tmp)
+        MainForm.player.GetPlayerVolume(volume, rightVolume)
         ' Assigning Value raises ValueChanged, so loading also writes this volume back to both
         ' player channels.
         SlideVolume.Value = volume
         ' The value is read back from the main label written in SlideRefresh_ValueChanged, so it
         ' depends on the "<n>ms" format there; trimming m and s from both ends leaves the number,
         ' and CDbl throws on any other text.
-        SlideRefresh.Value = CDbl(MainForm.LabelSampleRate.Text.ToString().Trim("m"c, "s"c))
+        SlideRefresh.Value = CDbl(MainForm.LabelSampleRate.Text.Trim("m"c, "s"c))
         SlideOffset.Value = MainForm.LeftVolume
     End Sub
 
@@ -81,14 +79,9 @@ Public Class SettingsForm
     End Sub
 
     Private Sub ButtonInfo_Click(sender As Object, e As EventArgs) Handles ButtonInfo.Click
-        Dim filenameBuilder As StringBuilder
-        Dim process As Process
-        Dim stream1 As Stream = Nothing
-        filenameBuilder = New StringBuilder()
-        process = New Process()
-        filenameBuilder.Append("info.html")
+        Dim process As New Process()
         ' Shell execute opens the file with its associated program.
-        process.StartInfo.FileName = filenameBuilder.ToString()
+        process.StartInfo.FileName = "info.html"
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
         StartWithOpener(process)
@@ -96,13 +89,8 @@ Public Class SettingsForm
     End Sub
 
     Private Sub ButtonHelp_Click(sender As Object, e As EventArgs) Handles ButtonHelp.Click
-        Dim filenameBuilder As StringBuilder
-        Dim process As Process
-        Dim stream1 As Stream = Nothing
-        filenameBuilder = New StringBuilder()
-        process = New Process()
-        filenameBuilder.Append("help.mht")
-        process.StartInfo.FileName = filenameBuilder.ToString()
+        Dim process As New Process()
+        process.StartInfo.FileName = "help.mht"
         process.StartInfo.UseShellExecute = True
         process.StartInfo.RedirectStandardOutput = False
         StartWithOpener(process)
