@@ -26,7 +26,7 @@ Partial Class SettingsForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SettingsForm))
         Me.SlideRefresh = New NationalInstruments.UI.WindowsForms.Slide()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.LabelRefesh = New System.Windows.Forms.Label()
+        Me.LabelRefresh = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.SlideOffset = New NationalInstruments.UI.WindowsForms.Slide()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -70,16 +70,16 @@ Partial Class SettingsForm
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "Refresh Rate"
         '
-        'LabelRefesh
+        'LabelRefresh
         '
-        Me.LabelRefesh.AutoSize = True
-        Me.LabelRefesh.BackColor = System.Drawing.Color.Transparent
-        Me.LabelRefesh.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelRefesh.Location = New System.Drawing.Point(56, 198)
-        Me.LabelRefesh.Name = "LabelRefesh"
-        Me.LabelRefesh.Size = New System.Drawing.Size(35, 18)
-        Me.LabelRefesh.TabIndex = 2
-        Me.LabelRefesh.Text = "100"
+        Me.LabelRefresh.AutoSize = True
+        Me.LabelRefresh.BackColor = System.Drawing.Color.Transparent
+        Me.LabelRefresh.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelRefresh.Location = New System.Drawing.Point(56, 198)
+        Me.LabelRefresh.Name = "LabelRefresh"
+        Me.LabelRefresh.Size = New System.Drawing.Size(35, 18)
+        Me.LabelRefresh.TabIndex = 2
+        Me.LabelRefresh.Text = "100"
         '
         'Label2
         '
@@ -247,7 +247,7 @@ Partial Class SettingsForm
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.SlideOffset)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.LabelRefesh)
+        Me.Controls.Add(Me.LabelRefresh)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.SlideRefresh)
         Me.DoubleBuffered = True
@@ -266,7 +266,7 @@ Partial Class SettingsForm
     End Sub
     Friend WithEvents SlideRefresh As NationalInstruments.UI.WindowsForms.Slide
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents LabelRefesh As System.Windows.Forms.Label
+    Friend WithEvents LabelRefresh As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents SlideOffset As NationalInstruments.UI.WindowsForms.Slide
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -14,7 +14,7 @@ Public Class SettingsForm
     End Sub
 
     Private Sub SlideRefresh_ValueChanged(sender As Object, e As EventArgs) Handles SlideRefresh.ValueChanged
-        LabelRefesh.Text = CStr(SlideRefresh.Value)
+        LabelRefresh.Text = CStr(SlideRefresh.Value)
         ' The slide range 100 to 500 in steps of 25 keeps the timer interval at 100 ms or more.
         MainForm.Timer_Master.Interval = CInt(SlideRefresh.Value)
         MainForm.LabelSampleRate.Text = SlideRefresh.Value.ToString() & "ms"

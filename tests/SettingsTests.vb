@@ -30,7 +30,7 @@ Public Class SettingsTests
         InSettings(
             Sub(Settings)
                 Settings.SlideRefresh.Value = 333
-                Assert.AreEqual("325", Settings.LabelRefesh.Text)
+                Assert.AreEqual("325", Settings.LabelRefresh.Text)
                 Assert.AreEqual(325, Main.Timer_Master.Interval)
                 Assert.AreEqual("325ms", Main.LabelSampleRate.Text)
                 Settings.ButtonRefreshReset.PerformClick()
