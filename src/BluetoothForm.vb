@@ -33,7 +33,6 @@ Public Class BluetoothForm
     ''' gives 363, the same X as ComboBoxCH.
     ''' </summary>
     Private Function GetColumnStartXposition(ByVal COL As Integer)
-        Dim X As Integer = 0
         Dim I As Integer
         Dim CurrentX As Integer
 
@@ -109,8 +108,6 @@ Public Class BluetoothForm
                     file.SetLength(0)
                     ButtonConnect.BackColor = System.Drawing.SystemColors.HotTrack
                     LabelInfo.Text = "Connecting Bluetooth Devices..."
-
-                    Dim DeviceAddress As String
 
                     For I As Integer = 0 To ListCount - 1
 ' GoTo re-enters the loop body without changing I, so a retry reads the same row again until it

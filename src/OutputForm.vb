@@ -2,9 +2,7 @@ Public Class OutputForm
 
     Private Sub ButtonOK_Click(sender As System.Object, e As System.EventArgs) Handles ButtonOK.Click
 
-        Dim Result As Integer = -1
-
-        Result = Me.ComboBoxOutPutDevice.SelectedIndex
+        Dim Result As Integer = Me.ComboBoxOutPutDevice.SelectedIndex
         ' Written even when nothing is chosen, so it can hold -1.
         MainForm.SelectedOutputDevice = Result
 
